@@ -1,6 +1,18 @@
 Partial Class FrmCallList
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private components As System.ComponentModel.IContainer
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents Linecs As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx

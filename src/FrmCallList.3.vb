@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports FarPoint.Win.Spread
 Imports ixteVo.FarpointGrid
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports Newtonsoft.Json
 Imports System.Runtime.ExceptionServices
 Imports WindowsApp.ModuleCallSpread
@@ -10,7 +10,7 @@ Imports System.Net.Http
 Imports Microsoft.Win32
 Imports FarPoint.Win
 Imports DevComponents.Editors
-Imports cspWonmu
+Imports pelnodexWonmu
 Imports MySqlX.XDevAPI.Common
 
 Partial Public Class FrmCallList
@@ -175,7 +175,7 @@ Partial Public Class FrmCallList
         ' allowed.
         If result.Days < 0 Then
             Msg("시작일자와 종료일자 기간이 맞지 않습니다. 확인해주세요.", MessageBoxButtons.OK, 1, "")
-            dtpSymd.Focus()
+            dtpMSymd.Focus()
             Exit Sub
         End If
 
@@ -190,9 +190,9 @@ Partial Public Class FrmCallList
 
         ' The first character of the combo text is the call-type code. "0" (or a list of one item)
         ' applies no type filter.
-        If cmbGubun.Items.Count > 1 AndAlso (Left(cmbGubun.Text, 1) <> "0") AndAlso cmbGubun.SelectedIndex > -1 Then
+        If cmbGubun.Items.Count > 1 AndAlso (Strings.Left(cmbGubun.Text, 1) <> "0") AndAlso cmbGubun.SelectedIndex > -1 Then
             sbSQL = sbSQL & " 
-           AND ca_gubun = '" & Left(cmbGubun.Text, 1) & "' "
+           AND ca_gubun = '" & Strings.Left(cmbGubun.Text, 1) & "' "
         End If
 
         ' Checked lists calls already linked to a chart. Unchecked lists only calls still waiting
@@ -217,7 +217,7 @@ Partial Public Class FrmCallList
                             sCheori = "1"
                         Case "미처리"
                             sCheori = "2"
-                        Case "보완"
+                        Case "보완", "보류"
                             sCheori = "3"
                         Case "완료"
                             sCheori = "4"
@@ -266,7 +266,7 @@ Partial Public Class FrmCallList
 
             i = 0
             For Each AData In rsT.Rows
-                sID = Left(AData("ca_gubun"), 1)
+                sID = Strings.Left(AData("ca_gubun"), 1)
 
                 Select Case Trim(AData("ca_cheori") & "")
                     Case "1"
@@ -326,7 +326,7 @@ Partial Public Class FrmCallList
         rsT.Dispose()
     End Sub
 
-    Private Sub dtpMSymd_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpMSymd.ValueChanged
+    Private Sub dtpMSymd_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpMSymd.ValueChanged, dtpMEymd.ValueChanged
         If Not FormLoadChk Then Exit Sub
         MIRegiListLoad()
     End Sub

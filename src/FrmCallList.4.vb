@@ -1,6 +1,6 @@
 Imports Microsoft.VisualBasic.Interaction
 Imports DevExpress.XtraEditors
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports FarPoint.Win
 
 Partial Public Class FrmCallList

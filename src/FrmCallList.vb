@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports FarPoint.Win.Spread.CellType
 Imports System.Windows.Forms
 Imports DevExpress.XtraEditors
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports FarPoint.Win.Spread
 
 Imports GrapeCity.Spreadsheet

@@ -147,7 +147,7 @@ Partial Public Class FrmCallManagement
                                                   If ChildForm IsNot Me Then ChildForm.Close()
                                               Next
                                           End If
-                                          Owner.Activate()
+                                          Owner?.Activate()
                                       End Sub)
                            End If
                        End Sub)
@@ -311,6 +311,11 @@ AND bl_code = '{My.Computer.Name}' "
                 .IP = Trim(row("bl_etc5") & "")
 
                 SVConnection(LG)
+                If callManager Is Nothing Then
+                    callManager = lgCallManager
+                    AddHandler callManager.SendEvent, AddressOf CallManager_SendEvent
+                End If
+                callManager.Connection(.ID, .PW, .IP)
 
                 ' Success is judged only by IsConnected after SVConnection. No return code is
                 ' checked.
@@ -360,7 +365,7 @@ AND bl_code = '{My.Computer.Name}' "
         TableCreate(myCon, "", WSREC.DBDir, "crmadvice")
     End Sub
 
-    Private Sub tmr_Tick(sender As Object, e As EventArgs)
+    Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
         If LG.IsConnected = False Then
             SVConnection(LG)
         End If
@@ -384,6 +389,7 @@ AND bl_code = '{My.Computer.Name}' "
         End If
 
         txtMemo.Text = ""
+        txtMemo.Tag = Nothing
         txtBirth.Text = ""
         txtBirth.Tag = ""
         lbChart.Tag = ""
@@ -413,7 +419,7 @@ AND bl_code = '{My.Computer.Name}' "
         xTabTemp.Appearance.Header.BackColor = Color.Transparent
     End Sub
 
-    Private Sub btn환자정보_Click(sender As Object, e As EventArgs)
+    Private Sub btn환자정보_Click(sender As Object, e As EventArgs) Handles sBtnWj.Click
         Dim Chart As String = ""
 
         Chart = Trim(txtChart.Text & "")
@@ -426,7 +432,7 @@ AND bl_code = '{My.Computer.Name}' "
 
     End Sub
 
-    Private Sub btn예약_Click(sender As Object, e As EventArgs)
+    Private Sub btn예약_Click(sender As Object, e As EventArgs) Handles sBtnReserve.Click
         ' An empty chart means a first-visit booking keyed by phone number. Otherwise the booking
         ' is for an existing patient.
         If Trim(txtChart.Text & "") = "" Then
@@ -493,12 +499,12 @@ AND bl_code = '{My.Computer.Name}' "
 
     End Sub
 
-    Private Sub btnSave_Click(sender As Object, e As EventArgs)
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles sBtnSave.Click
         ' Clears only when Save succeeds, so the entered data survives a failed save.
         If Save() Then Clear()
     End Sub
 
-    Private Sub btnCancel_Click(sender As Object, e As EventArgs)
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles sBtnCancel.Click
         Clear()
 
         lbPNum.Text = ""
@@ -509,7 +515,7 @@ AND bl_code = '{My.Computer.Name}' "
         p수신대기.Visible = True
     End Sub
 
-    Private Sub btnExit_Click(sender As Object, e As EventArgs)
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles sBtnExit.Click
         ' Close is cancelled in FormClosing and only hides the window, so the reconnect timer is
         ' stopped here first.
         tmr.Stop()
@@ -517,7 +523,7 @@ AND bl_code = '{My.Computer.Name}' "
         Me.Close()
     End Sub
 
-    Private Sub sbtn전화걸기_Click(sender As Object, e As EventArgs)
+    Private Sub sbtn전화걸기_Click(sender As Object, e As EventArgs) Handles sbtn전화걸기.Click
         If FormLoadChk = False Then Exit Sub
 
         If Trim(txtNumber.Text & "") = "" And lbPNum.Text = "" Then
@@ -559,14 +565,14 @@ AND bl_code = '{My.Computer.Name}' "
 
     End Sub
 
-    Private Sub sbtn전화번호관리_Click(sender As Object, e As EventArgs)
+    Private Sub sbtn전화번호관리_Click(sender As Object, e As EventArgs) Handles sbtn전화번호관리.Click
         Dim frm As New FrmTelManage
 
         frm.StartPosition = FormStartPosition.CenterParent
         frm.Show()
     End Sub
 
-    Private Sub sbtn통화내용내역_Click(sender As Object, e As EventArgs)
+    Private Sub sbtn통화내용내역_Click(sender As Object, e As EventArgs) Handles sbtn통화내용내역.Click
         Dim frm As New FrmCallList(Me)
 
         frm.StartPosition = FormStartPosition.CenterParent

@@ -3,7 +3,7 @@ Imports pelnodexModCommon
 Partial Public Class FrmCallManagement
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub KT_EventRecode(sender As Object, e As AxKTPCBizLib._IKTPCBizXEvents_EventRecodeEvent)
+    Private Sub KT_EventRecode(sender As Object, e As AxKTPCBizLib._IKTPCBizXEvents_EventRecodeEvent) Handles KT.EventRecode
         ' KT recording result codes map to cc_recording values "1" through "6". Any other code
         ' leaves the column unchanged.
         Select Case e.nResult
@@ -30,7 +30,7 @@ Partial Public Class FrmCallManagement
         modCommon.My_EXECUTE(modCommon.myCon, sSQL, modCommon.WSREC.DBDir)
     End Sub
 
-    Private Sub KT_EventSyncRecode(sender As Object, e As AxKTPCBizLib._IKTPCBizXEvents_EventSyncRecodeEvent)
+    Private Sub KT_EventSyncRecode(sender As Object, e As AxKTPCBizLib._IKTPCBizXEvents_EventSyncRecodeEvent) Handles KT.EventSyncRecode
 
     End Sub
 
@@ -294,7 +294,7 @@ Partial Public Class FrmCallManagement
 
     End Sub
 
-    Private Sub BarManager1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarManager1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarManager1.ItemClick
         Dim cName As String = Replace(e.Item.Caption, " ", "")
         Select Case cName
             Case "회선청약"
@@ -358,7 +358,7 @@ Partial Public Class FrmCallManagement
         sForm.Show()
     End Sub
 
-    Private Sub sBtnDelete_Click(sender As Object, e As EventArgs)
+    Private Sub sBtnDelete_Click(sender As Object, e As EventArgs) Handles sBtnDelete.Click
         ' txtMemo.Tag holds the selected history row. Only then is there an advice record to
         ' delete, but the form is cleared either way.
         If TypeOf txtMemo.Tag Is DataRow Then
@@ -374,7 +374,7 @@ Partial Public Class FrmCallManagement
         lbPNum.Text = "" : p부재중.Visible = False : p통화중.Visible = False : p수신대기.Visible = True
     End Sub
 
-    Private Sub txtNumber_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub txtNumber_KeyDown(sender As Object, e As KeyEventArgs) Handles txtNumber.KeyDown
         If FormLoadChk = False Then Exit Sub
         If e.KeyCode <> Keys.Enter Then Exit Sub
 
@@ -430,7 +430,7 @@ Partial Public Class FrmCallManagement
         txtMemo.Focus()
     End Sub
 
-    Private Sub dtpSymd_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpSymd_ValueChanged(sender As Object, e As EventArgs) Handles dtpSymd1.ValueChanged, dtpEYmd1.ValueChanged
         If FormLoadChk = False Then Exit Sub
         Dim nChart As String = Trim(txtChart.Text & "")
         Dim nTel As String = Trim(txtNumber.Text & "")
@@ -438,7 +438,7 @@ Partial Public Class FrmCallManagement
         If nChart <> "" Or nTel <> "" Then HistoryLoad(nChart, nTel, False)
     End Sub
 
-    Private Sub dtpSymd2_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpSymd2_ValueChanged(sender As Object, e As EventArgs) Handles dtpSymd2.ValueChanged, dtpEYmd2.ValueChanged
         If FormLoadChk = False Then Exit Sub
         Dim nChart As String = Trim(txtChart.Text & "")
         Dim nTel As String = Trim(txtNumber.Text & "")
@@ -447,7 +447,7 @@ Partial Public Class FrmCallManagement
         If nChart <> "" Or nTel <> "" Then HistoryLoad(nChart, nTel, True)
     End Sub
 
-    Private Sub txtMemo_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtMemo_TextChanged(sender As Object, e As EventArgs) Handles txtMemo.TextChanged
         If FormLoadChk = False Then Exit Sub
         ' Memo edits mark a pending temp save only once a chart, name or number is filled in.
         If Trim(txtChart.Text & "") <> "" Or Trim(txtName.Text & "") <> "" Or Trim(txtNumber.Text & "") <> "" Then
@@ -455,7 +455,7 @@ Partial Public Class FrmCallManagement
         End If
     End Sub
 
-    Private Sub txtChart_LostFocus(sender As Object, e As EventArgs)
+    Private Sub txtChart_LostFocus(sender As Object, e As EventArgs) Handles txtChart.LostFocus, txtName.LostFocus, txtNumber.LostFocus
         If FormLoadChk = False Then Exit Sub
         ' While a memo is pending, the suggestion lists are left as they are.
         If TempCheck = True Then Exit Sub
@@ -473,7 +473,7 @@ Partial Public Class FrmCallManagement
         End Select
     End Sub
 
-    Private Sub lBox_LostFocus(sender As Object, e As EventArgs)
+    Private Sub lBox_LostFocus(sender As Object, e As EventArgs) Handles lBox.LostFocus, lBox2.LostFocus, lbox3.LostFocus
         If FormLoadChk = False Then Exit Sub
         sender.visible = False
     End Sub

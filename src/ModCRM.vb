@@ -425,8 +425,8 @@ Module ModCRM
         Dim ConStr As String
         Dim Con As New MySqlConnection
         Try
-            ConStr = "SERVER=203.0.113.10;"
-            ConStr &= "PORT=3108;"
+            ConStr = "SERVER=" & My.Settings.KT_RECODE_SERVER & ";"
+            ConStr &= "PORT=" & My.Settings.KT_RECODE_PORT & ";"
             ConStr &= "UID=root;"
             ConStr &= "PWD=YOUR_PASSWORD;"
             ConStr &= "DATABASE=CPM;"
@@ -511,5 +511,58 @@ Module ModCRM
         Dim SQL As String = String.Format(vbCrLf & "UPDATE crmcall SET cc_chart = '{0}' WHERE cc_auto = {1} ", MySqlHelper.EscapeString(If(Chart, "")), CcAuto)
         My_EXECUTE(myCon, SQL, WSREC.DBDir)
     End Sub
+
+    ''' <summary>
+    ''' The call clock: a timestamp text that CTime_TimePlus turns back into a span.
+    ''' </summary>
+    Friend Function Get_ComputerCallTime() As String
+        Return Format(Now, "yyyy-MM-dd HH:mm:ss")
+    End Function
+
+    Friend Sub Time_ComputerCallTime(ByRef sTime As String)
+        sTime = Get_ComputerCallTime()
+    End Sub
+
+    ''' <summary>
+    ''' The span from start to end; a missing start gives a zero span.
+    ''' </summary>
+    Friend Function CTime_TimePlus(sTime As String, eTime As String) As TimeSpan
+        If Trim(sTime & "") = "" Or Trim(eTime & "") = "" Then Return TimeSpan.Zero
+        Return CDate(eTime) - CDate(sTime)
+    End Function
+
+    Friend Function cTimer(Sec As Integer) As TimeSpan
+        Return TimeSpan.FromSeconds(Sec)
+    End Function
+
+    Friend Function Get_HyphenDeleteNumber(TelNumber As String) As String
+        Return Replace(TelNumber & "", "-", "")
+    End Function
+
+    ''' <summary>
+    ''' Runs SQL whose values are the parameters @p0, @p1, ... in order.
+    ''' </summary>
+    Private Function SqlParamCommand(SQL As String, ParamArray Values() As Object) As MySqlCommand
+        Dim Cmd As New MySqlCommand(SQL, myCon)
+        For I As Integer = 0 To UBound(Values)
+            Cmd.Parameters.AddWithValue("@p" & I, Values(I))
+        Next
+        Return Cmd
+    End Function
+
+    Friend Function SqlSelect(SQL As String, ParamArray Values() As Object) As DataTable
+        Dim dt As New DataTable
+        Using da As New MySqlDataAdapter(SqlParamCommand(SQL, Values))
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    Friend Function SqlExecute(SQL As String, ParamArray Values() As Object) As Long
+        Using Cmd As MySqlCommand = SqlParamCommand(SQL, Values)
+            Cmd.ExecuteNonQuery()
+            Return Cmd.LastInsertedId
+        End Using
+    End Function
 
 End Module

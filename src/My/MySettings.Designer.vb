@@ -91,5 +91,29 @@ Namespace My
                 Me("KT_AUTH_KEY") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public Property KT_RECODE_SERVER() As String
+            Get
+                Return CType(Me("KT_RECODE_SERVER"),String)
+            End Get
+            Set
+                Me("KT_RECODE_SERVER") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("3306")>  _
+        Public Property KT_RECODE_PORT() As String
+            Get
+                Return CType(Me("KT_RECODE_PORT"),String)
+            End Get
+            Set
+                Me("KT_RECODE_PORT") = value
+            End Set
+        End Property
     End Class
 End Namespace
