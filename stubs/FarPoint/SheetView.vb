@@ -40,7 +40,9 @@ Namespace FarPoint.Win.Spread
         Public ReadOnly Property Rows As RowCollection
         Public ReadOnly Property Cells As CellCollection
 
-        ''' <summary>Back to an empty sheet with default headers.</summary>
+        Private Const DefaultColumnCount As Integer = 26, DefaultRowCount As Integer = 500
+
+        ''' <summary>Back to an empty sheet of the default size (26 columns A-Z, 500 rows) with default headers.</summary>
         Public Sub Reset()
             ColList.Clear() : RowList.Clear()
             _ColumnHeader = New SheetHeader(Me, True) : _RowHeader = New SheetHeader(Me, False)
@@ -49,6 +51,8 @@ Namespace FarPoint.Win.Spread
             _ColumnHeader.Rows.Get(0).Height = 22
             _Columns = New ColumnCollection(Me) : _Rows = New RowCollection(Me) : _Cells = New CellCollection(Me, Nothing)
             ActiveRow = -1 : ActiveCol = -1
+            ColumnCount = DefaultColumnCount
+            RowCount = DefaultRowCount
             View?.RebuildView()
         End Sub
 
@@ -198,10 +202,12 @@ Namespace FarPoint.Win.Spread
                 Dim t = CellText(row, c)
                 Dim tt = TryCast(EffectiveType(row, c), TextCellType)
                 Dim sz As Size
-                If tt IsNot Nothing AndAlso tt.WordWrap Then
-                    sz = TextRenderer.MeasureText(If(t = "", "X", t), f, New Size(Math.Max(1, CInt(col.Width) - 6), Integer.MaxValue), TextFormatFlags.WordBreak Or TextFormatFlags.TextBoxControl)
+                If t = "" OrElse ((tt Is Nothing OrElse Not tt.WordWrap) AndAlso Not t.Contains(vbLf)) Then
+                    sz = New Size(0, f.Height)
+                ElseIf tt IsNot Nothing AndAlso tt.WordWrap Then
+                    sz = TextRenderer.MeasureText(t, f, New Size(Math.Max(1, CInt(col.Width) - 6), Integer.MaxValue), TextFormatFlags.WordBreak Or TextFormatFlags.TextBoxControl)
                 Else
-                    sz = TextRenderer.MeasureText(If(t = "", "X", t), f)
+                    sz = TextRenderer.MeasureText(t, f)
                 End If
                 best = Math.Max(best, sz.Height + 6)
             Next
@@ -355,7 +361,7 @@ Namespace FarPoint.Win.Spread
 
         Private Sub Changed()
             If Header Is Nothing Then
-                If Idx < _sheet.RowList.Count AndAlso _sheet.RowList(Idx) Is Me Then _sheet.View?.SyncRow(Idx)
+                If Idx >= 0 AndAlso Idx < _sheet.RowList.Count AndAlso _sheet.RowList(Idx) Is Me Then _sheet.View?.SyncRow(Idx)
             ElseIf Header Is _sheet.ColumnHeader Then
                 _sheet.View?.SyncHeaders()
             End If
@@ -501,7 +507,7 @@ Namespace FarPoint.Win.Spread
         Default Public ReadOnly Property Item(key As String) As Column
             Get
                 Dim l = _list()
-                Return If(l.FirstOrDefault(Function(c) c.Tag IsNot Nothing AndAlso CStr(c.Tag) = key), l.FirstOrDefault(Function(c) c.Label = key))
+                Return If(l.FirstOrDefault(Function(c) c.Tag IsNot Nothing AndAlso c.Tag.ToString() = key), l.FirstOrDefault(Function(c) c.Label = key))
             End Get
         End Property
         Public Function [Get](index As Integer) As Column
@@ -555,14 +561,14 @@ Namespace FarPoint.Win.Spread
     ''' <summary>A header or footer area: one header row/column by default, its cells and style.</summary>
     Public Class SheetHeader
         Private ReadOnly _sheet As SheetView
-        Private ReadOnly _cols As New List(Of Column), _rows As New List(Of Row)
+        Private ReadOnly _colList As New List(Of Column), _rowList As New List(Of Row)
         Private _visible As Boolean = True
         Friend ReadOnly CellMap As New Dictionary(Of Tuple(Of Integer, Integer), CellData)
 
         Friend Sub New(sheet As SheetView, columnHeader As Boolean)
             _sheet = sheet
-            _cols.Add(New Column(sheet, Me)) : _rows.Add(New Row(sheet, Me))
-            Columns = New ColumnCollection(sheet, Me, _cols) : Rows = New RowCollection(sheet, Me, _rows)
+            _colList.Add(New Column(sheet, Me)) : _rowList.Add(New Row(sheet, Me))
+            Columns = New ColumnCollection(sheet, Me, _colList) : Rows = New RowCollection(sheet, Me, _rowList)
             Cells = New CellCollection(sheet, Me)
         End Sub
 
