@@ -40,6 +40,7 @@ Public Module Harness
     End Sub
 
     Public Function Query(SQL As String) As DataTable
+        If _main Is Nothing Then Main.Activate()
         Return modCommon.My_SELECT(modCommon.myCon, SQL, modCommon.WSREC.DBDir)
     End Function
 
@@ -49,6 +50,7 @@ Public Module Harness
     End Function
 
     Public Sub Exec(SQL As String)
+        If _main Is Nothing Then Main.Activate()
         modCommon.My_EXECUTE(modCommon.myCon, SQL, modCommon.WSREC.DBDir)
     End Sub
 
