@@ -203,10 +203,8 @@ Partial Public Class FrmCallManagement
     ''' </summary>
     Friend Sub KTRecodeFileDownload(Seq As String, Mode As Integer, Chart As String, Name As String, Tel As String)
         If Not RecodeServerOpen() Then Exit Sub
-        Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand("SELECT rc_detail, HEX(rc_data) rc_hex FROM recording WHERE rc_callid = @p0", svCon)
-        Cmd.Parameters.AddWithValue("@p0", Seq)
         Dim dt As New DataTable
-        Using da As New MySql.Data.MySqlClient.MySqlDataAdapter(Cmd)
+        Using da As New MySql.Data.MySqlClient.MySqlDataAdapter(SqlParamCommand(svCon, "SELECT rc_detail, HEX(rc_data) rc_hex FROM recording WHERE rc_callid = @p0", Seq))
             da.Fill(dt)
         End Using
         Dim Detail As RecodeJsonDetail = If(dt.Rows.Count = 0, Nothing, JsonConvert.DeserializeObject(Of RecodeJsonDetail)(dt.Rows(0)("rc_detail") & ""))
@@ -224,10 +222,7 @@ Partial Public Class FrmCallManagement
     Friend Sub KTRecodeDelete(FileName As String, ccAuto As Integer)
         If Not RecodeServerOpen() Then Exit Sub
         Dim Detail As New RecodeJsonDetail With {.CallId = FileName, .Flag = 1, .Used = "N"}
-        Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand("UPDATE recording SET rc_detail = @p0 WHERE rc_callid = @p1", svCon)
-        Cmd.Parameters.AddWithValue("@p0", JsonConvert.SerializeObject(Detail))
-        Cmd.Parameters.AddWithValue("@p1", FileName)
-        Cmd.ExecuteNonQuery()
+        SqlParamCommand(svCon, "UPDATE recording SET rc_detail = @p0 WHERE rc_callid = @p1", JsonConvert.SerializeObject(Detail), FileName).ExecuteNonQuery()
         SqlExecute("UPDATE crmcall SET cc_etc1 = '' WHERE cc_auto = @p0", ccAuto)
         Popup("녹취기록이 삭제되었습니다", Me)
     End Sub

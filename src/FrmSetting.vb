@@ -11,10 +11,7 @@ Public Class FrmSetting
 
     Private Sub FrmSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The carrier defaults to the one the 통화매니저통신사 row names; KT wins, as at login.
-        Dim dt As DataTable = ModCRM.SqlSelect("SELECT bl_code FROM baselist WHERE bl_gubun = '통화매니저통신사' AND bl_code IN ('KT', 'LG')")
-        Dim IsLG As Boolean = dt.Select("bl_code = 'LG'").Length > 0 And dt.Select("bl_code = 'KT'").Length = 0
-        dt.Dispose()
-        If IsLG Then
+        If pelnodexModCommon.clsBaseList.Exists("통화매니저통신사", "LG") AndAlso Not pelnodexModCommon.clsBaseList.Exists("통화매니저통신사", "KT") Then
             rbLG.Checked = True
         Else
             rbKT.Checked = True

@@ -542,8 +542,8 @@ Module ModCRM
     ''' <summary>
     ''' Runs SQL whose values are the parameters @p0, @p1, ... in order.
     ''' </summary>
-    Private Function SqlParamCommand(SQL As String, ParamArray Values() As Object) As MySqlCommand
-        Dim Cmd As New MySqlCommand(SQL, myCon)
+    Friend Function SqlParamCommand(Con As MySqlConnection, SQL As String, ParamArray Values() As Object) As MySqlCommand
+        Dim Cmd As New MySqlCommand(SQL, Con)
         For I As Integer = 0 To UBound(Values)
             Cmd.Parameters.AddWithValue("@p" & I, Values(I))
         Next
@@ -552,14 +552,14 @@ Module ModCRM
 
     Friend Function SqlSelect(SQL As String, ParamArray Values() As Object) As DataTable
         Dim dt As New DataTable
-        Using da As New MySqlDataAdapter(SqlParamCommand(SQL, Values))
+        Using da As New MySqlDataAdapter(SqlParamCommand(myCon, SQL, Values))
             da.Fill(dt)
         End Using
         Return dt
     End Function
 
     Friend Function SqlExecute(SQL As String, ParamArray Values() As Object) As Long
-        Using Cmd As MySqlCommand = SqlParamCommand(SQL, Values)
+        Using Cmd As MySqlCommand = SqlParamCommand(myCon, SQL, Values)
             Cmd.ExecuteNonQuery()
             Return Cmd.LastInsertedId
         End Using
