@@ -1,4 +1,5 @@
-' Stand-in for the DevComponents DotNetBar controls (PanelEx, TabControlPanel, LabelX, ButtonX, ToastNotification, style objects and enums): WinForms Panel/Label/Button based.
+' Stand-in for the DevComponents DotNetBar controls (PanelEx, TabControlPanel, LabelX, ButtonX, ToastNotification,
+' style objects and enums; in Controls: TextBoxX, ComboBoxEx, Line): WinForms Panel/Label/Button/TextBox/ComboBox based.
 Imports System.Drawing.Drawing2D
 
 Namespace DevComponents.DotNetBar
@@ -242,7 +243,8 @@ Namespace DevComponents.DotNetBar
         Inherits PanelEx
     End Class
 
-    ' A WinForms Label; TextAlignment / TextLineAlignment set its TextAlign.
+    ' A WinForms Label that draws its text itself on one line, clipped to the control, placed by
+    ' TextAlignment / TextLineAlignment.
     Public Class LabelX
         Inherits Label
         Private _h As StringAlignment = StringAlignment.Near
@@ -253,17 +255,13 @@ Namespace DevComponents.DotNetBar
         Public Property SymbolSize As Single
         Public Property SymbolColor As Color
 
-        Public Sub New()
-            ApplyAlign()
-        End Sub
-
         Public Property TextAlignment As StringAlignment
             Get
                 Return _h
             End Get
             Set(value As StringAlignment)
                 _h = value
-                ApplyAlign()
+                Invalidate()
             End Set
         End Property
 
@@ -273,13 +271,14 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As StringAlignment)
                 _v = value
-                ApplyAlign()
+                Invalidate()
             End Set
         End Property
 
-        Private Sub ApplyAlign()
-            ' ContentAlignment: one bit per column, rows 4 bits apart.
-            TextAlign = CType((1 << CInt(_h)) << (4 * CInt(_v)), ContentAlignment)
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            ' TextFormatFlags: Left/HorizontalCenter/Right are 0/1/2, Top/VerticalCenter/Bottom 0/4/8.
+            Dim flags = CType(CInt(_h) Or (CInt(_v) << 2), TextFormatFlags) Or TextFormatFlags.SingleLine
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, flags)
         End Sub
     End Class
 
