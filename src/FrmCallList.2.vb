@@ -189,6 +189,7 @@ Partial Public Class FrmCallList
                 sRow += 1
                 For Each dR As DataRow In dt.Rows
                     .Cells(sRow, 0).Value = Trim(dR("bl_code") & "")
+                    .Rows(sRow).Tag = Trim(dR("bl_myung") & "")
                     .Rows(sRow).Height = .GetPreferredRowHeight(sRow, True, True)
                     sRow += 1
                 Next
@@ -203,9 +204,9 @@ Partial Public Class FrmCallList
             sSql = "
   SELECT COUNT(*) AS '전체' "
             For i As Integer = 1 To listcnt
-                ' For three categories this adds columns '1', '2' and '3'; IFNULL turns an empty
-                ' range's NULL sum into 0.
-                sSql &= vbCrLf & "  , IFNULL(SUM( CASE WHEN ca_gubun = '" & i & "' THEN 1 ELSE 0 END ), 0) AS '" & i & "' "
+                ' For three categories this adds columns '1', '2' and '3', each counting the code
+                ' kept on row i; IFNULL turns an empty range's NULL sum into 0.
+                sSql &= vbCrLf & "  , IFNULL(SUM( CASE WHEN ca_gubun = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(.Rows(i).Tag & "") & "' THEN 1 ELSE 0 END ), 0) AS '" & i & "' "
             Next
             sSql &= "
   FROM crmadvice 
@@ -223,7 +224,7 @@ Partial Public Class FrmCallList
                 .Cells(sRow, 1).Value = dR2("전체")
                 sRow += 1
                 For i As Integer = 1 To listcnt
-                    ' Ordinal 0 is the total, so ordinal i is the count for ca_gubun = i, written
+                    ' Ordinal 0 is the total, so ordinal i is the count for row i's code, written
                     ' to row i.
                     .Cells(i, 1).Value = dR2(i)
                 Next

@@ -62,13 +62,13 @@ Partial Public Class FrmCallManagement
     ''' </summary>
     Private Sub RegistRun()
         Dim KTDllPath = $"{Application.StartupPath}\KTOpenAPI.dll"
-        If IO.File.Exists(KTDllPath) Then commandExecute("cmd.exe", "cmd /k regsvr32 /s " & KTDllPath)
+        If IO.File.Exists(KTDllPath) Then commandExecute("cmd.exe", "cmd /c regsvr32 /s """ & KTDllPath & """")
 
         Dim KTOCXPath = $"{Application.StartupPath}\KTPMemberTree.ocx"
-        If IO.File.Exists(KTOCXPath) Then commandExecute("cmd.exe", "cmd /k regsvr32 /s " & KTOCXPath)
+        If IO.File.Exists(KTOCXPath) Then commandExecute("cmd.exe", "cmd /c regsvr32 /s """ & KTOCXPath & """")
 
         Dim LGOCXPath = $"{Application.StartupPath}\LGUBaseOpenApi.ocx"
-        If IO.File.Exists(LGOCXPath) Then commandExecute("cmd.exe", "cmd /k regsvr32 /s " & LGOCXPath)
+        If IO.File.Exists(LGOCXPath) Then commandExecute("cmd.exe", "cmd /c regsvr32 /s """ & LGOCXPath & """")
     End Sub
 
     Private Sub StartSocketServer()
@@ -228,9 +228,9 @@ AND bl_code = '{My.Computer.Name}' "
 
                 .ServerGubun = "1"
                 .AuthKey = My.Settings.KT_AUTH_KEY
-                .ID = row("bl_user")
-                .Pw = row("bl_etc1")
-                .MyTelNum = row("bl_etc2")
+                .ID = row("bl_user") & ""
+                .Pw = row("bl_etc1") & ""
+                .MyTelNum = row("bl_etc2") & ""
 
                 Dim rtn As Integer = KT.Login(.ServerGubun, .AuthKey, .ID, .Pw)
 

@@ -153,6 +153,8 @@ Partial Public Class FrmCallManagement
         ' example, a stored "010-1234-5678" becomes "01012345678" and matches a typed
         ' "010-1234-5678" once the hyphens are removed here.
         Tel = Replace(Num(Tel), "-", "")
+        ' An empty number matches no one, as when no record has the number.
+        If Tel = "" Then Chart = "" : Birthday = "" : Kwange = "" : Exit Function
 
         Dim sSQL As String = String.Format(vbCrLf &
                                            "SELECT wj_chart, wj_suname, wj_birthday, wj_black FROM wj " & vbCrLf &
@@ -197,6 +199,7 @@ Partial Public Class FrmCallManagement
             If frmDupList.dBlack = "1" Or frmDupList.dBlack = "true" Then
                 lbBlack.Visible = True
             End If
+            frmDupList.Dispose()
             frmDupList = Nothing
             TelUserInfoRead = True
         ElseIf wjCnt = 1 Then
@@ -246,8 +249,8 @@ Partial Public Class FrmCallManagement
         With modCommon.My_SELECT(modCommon.myCon, sSQL, modCommon.WSREC.DBDir)
             If .Rows.Count > 0 Then
                 With .Rows(0)
-                    txtwjChamgo.Text = .Item("wj_chamgo")
-                    txtwjMemo.Text = .Item("wj_memo")
+                    txtwjChamgo.Text = .Item("wj_chamgo") & ""
+                    txtwjMemo.Text = .Item("wj_memo") & ""
                 End With
             End If
             .Dispose()
@@ -462,13 +465,13 @@ Partial Public Class FrmCallManagement
 
         Select Case sender.name
             Case txtChart.Name
-                If lBox.Focus = True Then Exit Sub
+                If lBox.Focused = True Then Exit Sub
                 lBox.Visible = False
             Case txtName.Name
-                If lBox2.Focus = True Then Exit Sub
+                If lBox2.Focused = True Then Exit Sub
                 lBox2.Visible = False
             Case txtNumber.Name
-                If lbox3.Focus = True Then Exit Sub
+                If lbox3.Focused = True Then Exit Sub
                 lbox3.Visible = False
         End Select
     End Sub

@@ -5,6 +5,8 @@ Imports MySql.Data.MySqlClient
 Public Class HistoryControl
     Private newLeftSprLeft As Integer
     Private chart As String '차트번호
+    Private searchTel As String
+    Private tempGubun As Boolean
 
     Private FormLoadChk As Boolean = False
     Public Event CellDoubleClick(dr As DataRow)
@@ -27,6 +29,8 @@ Public Class HistoryControl
 
     Public Sub CallLoad(chart As String, Optional SearchStr As String = "", Optional SearchTel As String = "", Optional TempGubun As Boolean = False)
         Me.chart = chart
+        Me.searchTel = SearchTel
+        Me.tempGubun = TempGubun
         Dim SpdData As DataTable
         Dim strQuery As String
         Dim i As Integer = 0
@@ -238,9 +242,9 @@ Public Class HistoryControl
 
             Popup("과거내역이 삭제되었습니다.", Me, 3000)
 
-            ' Reloading with only the chart drops any active search filter and the temp-saved
-            ' flag.
-            CallLoad(chart)
+            ' Reloading with the loaded chart, number and temp-saved flag drops any active search
+            ' filter.
+            CallLoad(chart, "", searchTel, tempGubun)
         End With
     End Sub
 
@@ -256,11 +260,10 @@ Public Class HistoryControl
                 ' Colons and dashes are removed so a typed time such as 09:30:00 becomes 093000,
                 ' matching the digit-only form that CallLoad reformats for display.
                 Dim Ltime As String = Replace(Replace(TxtPastSearch.Text, ":", ""), "-", "")
-                ' Only the search text is passed, so TempGubun falls back to False and searches
-                ' never cover temp-saved records.
-                CallLoad(chart, Ltime)
+                ' The search keeps the loaded chart, number and temp-saved flag.
+                CallLoad(chart, Ltime, searchTel, tempGubun)
             Else
-                CallLoad(chart)
+                CallLoad(chart, "", searchTel, tempGubun)
             End If
 
             TxtPastSearch.Visible = False

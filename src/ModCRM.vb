@@ -67,6 +67,7 @@ Module ModCRM
                     End With
                     Application.Run(New FrmCallManagement())
                 End If
+                GC.KeepAlive(hMutex)
             End If
         End If
     End Sub
@@ -358,7 +359,7 @@ Module ModCRM
         Catch ex As Exception
             SpreadSetCursor = ex.Message
         Finally
-            SpreadSetCursor = Space(1)
+            If SpreadSetCursor Is Nothing Then SpreadSetCursor = Space(1)
         End Try
     End Function
 
@@ -412,7 +413,7 @@ Module ModCRM
     Friend Sub AddOcx()
         ' Registers the DLL silently from the startup folder, then records OCXCheck in settings.
         Dim OcxPath As String = String.Format("{0}\KTOpenAPI.dll", Application.StartupPath)
-        commandExecute("cmd.exe", "cmd /k regsvr32 /s """ & OcxPath & """", True, False)
+        commandExecute("cmd.exe", "cmd /c regsvr32 /s """ & OcxPath & """", True, False)
         With New My.MySettings
             If Not .OCXCheck Then
                 .OCXCheck = True
@@ -427,8 +428,8 @@ Module ModCRM
         Try
             ConStr = "SERVER=" & My.Settings.KT_RECODE_SERVER & ";"
             ConStr &= "PORT=" & My.Settings.KT_RECODE_PORT & ";"
-            ConStr &= "UID=root;"
-            ConStr &= "PWD=YOUR_PASSWORD;"
+            ConStr &= "UID=" & My.Settings.KT_RECODE_UID & ";"
+            ConStr &= "PWD=" & My.Settings.KT_RECODE_PWD & ";"
             ConStr &= "DATABASE=CPM;"
             ConStr &= "ALLOW USER VARIABLES=TRUE;"
             Con.ConnectionString = ConStr

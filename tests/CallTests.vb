@@ -88,6 +88,12 @@ Public Class CallTests
         Assert.Equal("", frm.txtChart.Text)
         Assert.Equal("약국", frm.txtName.Text)
         Assert.Equal("거래처", frm.txtTelBigo.Text)
+
+        ' An empty number finds no one, not a patient without a number.
+        Exec("INSERT INTO wj (wj_chart, wj_suname) VALUES ('00000077', '전화없음')")
+        frm.txtNumber.Text = ""
+        Key(frm.txtNumber, Keys.Enter)
+        Assert.Equal("", frm.txtChart.Text & frm.txtName.Text)
     End Sub
 
     <Fact>
@@ -96,8 +102,11 @@ Public Class CallTests
         Exec("UPDATE baselist SET bl_code = 'KT' WHERE bl_gubun = '통화매니저통신사'")
         Exec($"DELETE FROM baselist WHERE bl_gubun = '통화매니저' AND bl_code = '{Environment.MachineName}'")
         Exec("INSERT INTO baselist (bl_gubun, bl_code, bl_myung, bl_user, bl_etc1, bl_etc2) VALUES " &
-             $"('통화매니저', '{Environment.MachineName}', 'KT', 'ktuser', HEX(AES_ENCRYPT('ktpw', 'ENC_PWD_PLACEHOLDER')), '0311112222')")
+             $"('통화매니저', '{Environment.MachineName}', 'KT', 'ktuser', '', '0311112222')")
         Try
+            ' A password that does not decrypt does not stop the login.
+            MenuClick(frm.dBtnAPISetting, "API재연결")
+            Exec("UPDATE baselist SET bl_etc1 = HEX(AES_ENCRYPT('ktpw', 'ENC_PWD_PLACEHOLDER')) WHERE bl_gubun = '통화매니저' AND bl_myung = 'KT'")
             MenuClick(frm.dBtnAPISetting, "API재연결")
             Send(Port("IXTEVO_KT_PORT"), "RING 01012345678 0 0311112222 DB-55")
             Pump(Function() frm.lbPNum.Text = "010-1234-5678")

@@ -29,6 +29,18 @@ Public Class ListTests
             Key(frm.txtSearchGubun, Keys.Enter)
             Assert.True(Enumerable.Range(0, .RowCount).All(Function(r) .Cells(r, .Columns("처리").Index).Value = "보류"))
 
+            ' Each summary row counts its own category's code, whatever their order.
+            Exec("INSERT INTO baselist (bl_gubun, bl_code, bl_myung) VALUES ('통화매니저구분', '상담', '10')")
+            Exec("INSERT INTO crmadvice (ca_ymd, ca_memo, ca_gubun, ca_cheori) VALUES (DATE_FORMAT(NOW(), '%Y%m%d'), '문의 메모', '2', '1')")
+            Try
+                frm.sBtnRefresh.PerformClick()
+                With frm.sprSum.Sheets(0)
+                    Assert.Equal("0", .Cells(Enumerable.Range(1, .RowCount - 1).First(Function(r) .Cells(r, 0).Value = "상담"), 1).Value & "")
+                End With
+            Finally
+                Exec("DELETE FROM baselist WHERE bl_gubun = '통화매니저구분' AND bl_myung = '10'")
+            End Try
+
             DoubleClick(frm.sprCsList, .RowCount - 1, 1)
         End With
         Assert.True(frm.IsDisposed)

@@ -93,6 +93,18 @@ Public Class NoteTests
             DoubleClick(grid, 0, 1)
             Assert.Equal("둘째 메모", frm.txtMemo.Text)
             Assert.Equal("둘째 메모", DirectCast(frm.txtMemo.Tag, DataRow)("ca_memo"))
+
+            ' History loaded by a number without a chart keeps that number for a search and a delete.
+            Exec("INSERT INTO crmadvice (ca_ymd, ca_tel, ca_memo, ca_gubun, ca_cheori) VALUES " &
+                 "(DATE_FORMAT(NOW(), '%Y%m%d'), '01044440000', '번호 메모', '1', '1'), (DATE_FORMAT(NOW(), '%Y%m%d'), '01044440000', '번호 둘째', '1', '1')")
+            LookUp("010-4444-0000")
+            HeaderClick(grid, .Columns("통화내용").Index, MouseButtons.Right)
+            frm.hisCtrl1.TxtPastSearch.Text = "둘째"
+            Key(frm.hisCtrl1.TxtPastSearch, Keys.Enter)
+            Assert.Equal(1, .RowCount)
+            .SetActiveCell(0, 1)
+            Key(grid, Keys.Delete)
+            Assert.Equal("번호 메모", .Cells(0, .Columns("통화내용").Index).Value)
         End With
     End Sub
 

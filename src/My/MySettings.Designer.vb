@@ -115,5 +115,29 @@ Namespace My
                 Me("KT_RECODE_PORT") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("root")>  _
+        Public Property KT_RECODE_UID() As String
+            Get
+                Return CType(Me("KT_RECODE_UID"),String)
+            End Get
+            Set
+                Me("KT_RECODE_UID") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_PASSWORD")>  _
+        Public Property KT_RECODE_PWD() As String
+            Get
+                Return CType(Me("KT_RECODE_PWD"),String)
+            End Get
+            Set
+                Me("KT_RECODE_PWD") = value
+            End Set
+        End Property
     End Class
 End Namespace
