@@ -87,7 +87,7 @@ Public Class ListTests
         Exec("INSERT INTO crmcall (cc_ymd, cc_stime, cc_tel, cc_id, cc_gubun, cc_chk, cc_recording, cc_etc1, cc_etc3) VALUES " &
              "(DATE_FORMAT(NOW(), '%Y%m%d'), '100000', '01012345678', 'admin', '0', '1', '2', 'REC-7', '00:01:10')")
         Dim ccAuto = Scalar("SELECT MAX(cc_auto) FROM crmcall")
-        Using con As New MySql.Data.MySqlClient.MySqlConnection($"Server={ixteVo.My.Settings.KT_RECODE_SERVER};Port={ixteVo.My.Settings.KT_RECODE_PORT};Uid=root;Pwd=YOUR_PASSWORD;Database=CPM")
+        Using con As New MySql.Data.MySqlClient.MySqlConnection($"Server={ixteVo.My.Settings.KT_RECODE_SERVER};Port={ixteVo.My.Settings.KT_RECODE_PORT};Uid={ixteVo.My.Settings.KT_RECODE_UID};Pwd={ixteVo.My.Settings.KT_RECODE_PWD};Database=CPM")
             con.Open()
             Call New MySql.Data.MySqlClient.MySqlCommand("REPLACE INTO recording VALUES ('REC-7', '{""call_id"":""REC-7"",""flag"":0,""used"":""Y""}', X'49443303')", con).ExecuteNonQuery()
         End Using
