@@ -109,7 +109,7 @@ Partial Public Class FrmCallList
             ' The sheet is unprotected only for the save and protected again afterward. An
             ' exception in SaveExcel would skip the re-protect.
             sht.Protect = False
-            Grid.SaveExcel(SFD.FileName, CType(6, FarPoint.Excel.ExcelSaveFlags))
+            Grid.SaveExcel(SFD.FileName, FarPoint.Excel.ExcelSaveFlags.SaveBothCustomRowAndColumnHeaders)
             sht.Protect = True
             Popup("엑셀 저장 완료했습니다.", Me, 3000)
         End If

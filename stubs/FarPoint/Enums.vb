@@ -164,11 +164,12 @@ Namespace FarPoint.Win.Spread.Model
 End Namespace
 
 Namespace FarPoint.Excel
-    ''' <summary>SaveColumnHeaders writes the header labels as the first line; SaveRowHeaders writes row numbers first.</summary>
+    ''' <summary>SaveCustomColumnHeaders writes the header labels as the first line; SaveCustomRowHeaders writes row numbers first.</summary>
     <Flags>
     Public Enum ExcelSaveFlags
         NoFlagsSet = 0
-        SaveColumnHeaders = 2
-        SaveRowHeaders = 4
+        SaveCustomRowHeaders = 2
+        SaveCustomColumnHeaders = 4
+        SaveBothCustomRowAndColumnHeaders = 6
     End Enum
 End Namespace

@@ -610,11 +610,11 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         ''' <summary>Writes every sheet as an Excel 97-2003 (.xls) worksheet: the shown columns and all rows;
-        ''' SaveColumnHeaders adds the header labels as the first line, SaveRowHeaders the row numbers.</summary>
+        ''' SaveCustomColumnHeaders adds the header labels as the first line, SaveCustomRowHeaders the row numbers.</summary>
         Public Function SaveExcel(fileName As String, flags As FarPoint.Excel.ExcelSaveFlags) As Boolean
             Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook()
-            Dim colHdr = (flags And FarPoint.Excel.ExcelSaveFlags.SaveColumnHeaders) <> 0
-            Dim rowHdr = (flags And FarPoint.Excel.ExcelSaveFlags.SaveRowHeaders) <> 0
+            Dim colHdr = (flags And FarPoint.Excel.ExcelSaveFlags.SaveCustomColumnHeaders) <> 0
+            Dim rowHdr = (flags And FarPoint.Excel.ExcelSaveFlags.SaveCustomRowHeaders) <> 0
             For Each sh In Sheets.List
                 Dim name = If(String.IsNullOrEmpty(sh.SheetName), "Sheet", sh.SheetName)
                 If wb.GetSheetIndex(name) >= 0 Then name &= CStr(wb.NumberOfSheets + 1)
