@@ -39,7 +39,7 @@ Partial Public Class FrmCallList
     Friend TempChart As String
     Friend TongsinStr As String
     Private FormLoadChk As Boolean = False
-    Private Sub FrmAskList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmCallList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ModCRM.SpreadSetCursor(Me)
         dtpSymd.Value = Date.Now
         dtpEYmd.Value = Date.Now

@@ -84,7 +84,7 @@ Partial Public Class FrmCallManagement
     ''' APILogin must run before APIButtonVisible, because it sets TongsinStr. FormLoadChk is set
     ''' last, so the dial button does nothing until loading finishes.
     ''' </summary>
-    Private Sub FrmCRM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmCallManagement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CreateTables()
         FormLocationLoad()
 
@@ -330,7 +330,7 @@ AND bl_code = '{My.Computer.Name}' "
         dt.Dispose()
     End Sub
 
-    Private Sub FrmCRM_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmCallManagement_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing never disposes this form unless _isShutdownCalled is set. The socket server and
         ' the provider session stay alive while the window is hidden.
         If _isShutdownCalled = False Then
@@ -345,7 +345,7 @@ AND bl_code = '{My.Computer.Name}' "
         End If
     End Sub
 
-    Private Sub FrmCRM_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FrmCallManagement_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Errors from closing the connection are swallowed, so shutdown always completes.
         Try
             ConClose(svCon)
@@ -353,7 +353,7 @@ AND bl_code = '{My.Computer.Name}' "
         End Try
     End Sub
 
-    Private Sub FrmCRM_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmCallManagement_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Stores the process's main window handle, which need not be this form's own Handle.
         SettingsIntPtr.CallManagementWindowHandle = Process.GetCurrentProcess.MainWindowHandle
         lbSub.Focus()
