@@ -9,8 +9,8 @@ Partial Public Class FrmCallList
     Private Sub sprPList_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprPList.CellClick
         With sprPList.Sheets(0)
             If e.ColumnHeader = False AndAlso e.Button = System.Windows.Forms.MouseButtons.Left Then
-                Dim ArrHp() As String = Nothing
                 Dim ArrChart() As String = Nothing
+                Dim ArrName() As String = Nothing
                 Dim tmpChartNo As String = ""
 
                 Dim names As New FarPoint.Win.Spread.CellType.ComboBoxCellType
@@ -23,14 +23,14 @@ Partial Public Class FrmCallList
                     If Tel = "" Then Exit Sub
                     Tel = ModCRM.Num(Tel)
 
-                    existFlag = ReadChartByTel(Tel, ArrHp, ArrChart)
+                    existFlag = ReadChartByTel(Tel, ArrChart, ArrName)
 
                     If existFlag Then
                         ' ReadChartByTel returns chart numbers in the first array and names in the
                         ' second. So the list shows chart numbers, and the cell Value holds the
                         ' matching name.
-                        names.ItemData = ArrChart
-                        names.Items = ArrHp
+                        names.ItemData = ArrName
+                        names.Items = ArrChart
                         names.EditorValue = FarPoint.Win.Spread.CellType.EditorValue.ItemData
                         names.Editable = True
                         names.AutoFillAutoCompleteCustomSource = True
@@ -55,7 +55,7 @@ Partial Public Class FrmCallList
         End With
     End Sub
 
-    Private Function ReadChartByTel(Tel As String, ByRef Arr1() As String, ByRef Arr2() As String) As Boolean
+    Private Function ReadChartByTel(Tel As String, ByRef ArrChart() As String, ByRef ArrName() As String) As Boolean
         Dim strQry As String = ""
         Dim ReadDt As DataTable = Nothing
         Dim i As Integer
@@ -74,16 +74,16 @@ Partial Public Class FrmCallList
         ' Arrays get Count + 1 slots, because ReDim takes the upper bound. Slot 0 stays blank so
         ' the drop-down offers an empty choice. For example, two matching rows give three entries:
         ' blank, first and second.
-        ReDim Arr1(ReadDt.Rows.Count)
-        ReDim Arr2(ReadDt.Rows.Count)
-        Arr1(0) = ""
-        Arr2(0) = ""
+        ReDim ArrChart(ReadDt.Rows.Count)
+        ReDim ArrName(ReadDt.Rows.Count)
+        ArrChart(0) = ""
+        ArrName(0) = ""
         i = 1
         For Each dr As DataRow In ReadDt.Rows
             Dim strChart As String = Trim(dr("wj_chart") & "")
-            Dim strComplex As String = Trim(dr("wj_suname") & "")
-            Arr1(i) = strChart
-            Arr2(i) = strComplex
+            Dim strName As String = Trim(dr("wj_suname") & "")
+            ArrChart(i) = strChart
+            ArrName(i) = strName
             i += 1
         Next
         ReadDt.Dispose()
@@ -97,7 +97,7 @@ Partial Public Class FrmCallList
 
         With sprPList.Sheets(0)
             Dim tmpChartNo As String = ""
-            Dim tmpComplex As String = ""
+            Dim tmpName As String = ""
 
             ' Picking the blank entry clears the customer name, and an empty chart number is still
             ' saved below.
@@ -107,8 +107,8 @@ Partial Public Class FrmCallList
                 ' Text is the chosen chart number and Value is the customer name paired with it in
                 ' ItemData.
                 tmpChartNo = Trim(.Cells(e.Row, .Columns("차트번호").Index).Text & "")
-                tmpComplex = Trim(.Cells(e.Row, .Columns("차트번호").Index).Value & "")
-                .Cells(e.Row, .Columns("고객명").Index).Value = tmpComplex
+                tmpName = Trim(.Cells(e.Row, .Columns("차트번호").Index).Value & "")
+                .Cells(e.Row, .Columns("고객명").Index).Value = tmpName
             End If
 
             ' The row Tag holds the call record key, and rows without one are not saved.
@@ -121,19 +121,19 @@ Partial Public Class FrmCallList
     Private Sub sprPList_ButtonClicked(sender As Object, e As FarPoint.Win.Spread.EditorNotifyEventArgs) Handles sprPList.ButtonClicked
         With sprPList.Sheets(0)
             If e.Column = .Columns("다운로드").Index Then
-                Dim RGKS_Seq As String
+                Dim RecodeNum As String
                 Dim tmpChartnum As String,
                     tmpName As String,
                     tmpTelnum As String
-                RGKS_Seq = CStr(.Cells(e.Row, .Columns("다운로드").Index).Tag)
-                If RGKS_Seq = "" Then Exit Sub
+                RecodeNum = CStr(.Cells(e.Row, .Columns("다운로드").Index).Tag)
+                If RecodeNum = "" Then Exit Sub
 
                 tmpChartnum = Trim(.Cells(e.Row, .Columns("차트번호").Index).Value & "")
                 tmpName = Trim(.Cells(e.Row, .Columns("고객명").Index).Value & "")
                 tmpTelnum = Trim(.Cells(e.Row, .Columns("전화번호").Index).Value & "")
 
                 If Msg("선택한 녹취파일을 다운로드 하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Sub
-                public_Main.KTRecodeFileDownload(RGKS_Seq, 0, tmpChartnum, tmpName, tmpTelnum)
+                public_Main.KTRecodeFileDownload(RecodeNum, 0, tmpChartnum, tmpName, tmpTelnum)
             End If
         End With
     End Sub
@@ -141,13 +141,13 @@ Partial Public Class FrmCallList
     Private Sub tsmRecodeDelete_Click(sender As Object, e As EventArgs) Handles tsmRecodeDelete.Click
         If Msg("선택한 녹취기록을 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Sub
         With sprPList.Sheets(0)
-            Dim RGKS_Seq As Integer
-            Dim JSFilename As String
+            Dim ccAuto As Integer
+            Dim RecodeNum As String
 
-            RGKS_Seq = CInt(.Rows(.ActiveRowIndex).Tag)
-            JSFilename = CStr(.Cells(.ActiveRowIndex, .Columns("다운로드").Index).Tag)
+            ccAuto = CInt(.Rows(.ActiveRowIndex).Tag)
+            RecodeNum = CStr(.Cells(.ActiveRowIndex, .Columns("다운로드").Index).Tag)
 
-            public_Main.KTRecodeDelete(JSFilename, RGKS_Seq)
+            public_Main.KTRecodeDelete(RecodeNum, ccAuto)
             ' The list is reloaded so the deleted record disappears from the grid.
             ListPHLoad()
         End With

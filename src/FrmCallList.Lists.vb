@@ -107,9 +107,9 @@ Partial Public Class FrmCallList
 
             sRow = 0
 
-            Dim mUsr As String = ""
+            Dim Gubun As String = ""
             For Each dR As DataRow In dt.Rows
-                mUsr = Strings.Left(dR("ca_gubun"), 1)
+                Gubun = Strings.Left(dR("ca_gubun"), 1)
                 Dim chkstr As String = Trim(dR("ca_cheori") & "")
                 Dim chkstr2 As String
                 Select Case chkstr
@@ -136,7 +136,7 @@ Partial Public Class FrmCallList
                     ' dashes after the fourth and sixth.
                     .Cells(sRow, .Columns("일자").Index).Value = Format(Val(Trim(dR("ca_ymd"))), "0000-00-00")
                 End If
-                .Cells(sRow, .Columns("구분").Index).Value = ModCRM.GubunRead(mUsr, "")
+                .Cells(sRow, .Columns("구분").Index).Value = ModCRM.GubunRead(Gubun, "")
                 .Cells(sRow, .Columns("처리").Index).Value = chkstr2
                 .Cells(sRow, .Columns("차트번호").Index).Value = Trim(dR("ca_chart") & "")
                 .Cells(sRow, .Columns("고객명").Index).Value = Trim(dR("ca_name") & "")

@@ -157,7 +157,7 @@ Partial Public Class FrmCallList
         Dim sTmpGubun, sCheori As String
         Dim sbSQL As String
         Dim AData As DataRow
-        Dim sID As String = ""
+        Dim Gubun As String = ""
         Dim i As Integer
         Dim S_Date, E_Date As String
         S_Date = Format(dtpMSymd.Value, "yyyyMMdd")
@@ -266,7 +266,7 @@ Partial Public Class FrmCallList
 
             i = 0
             For Each AData In rsT.Rows
-                sID = Strings.Left(AData("ca_gubun"), 1)
+                Gubun = Strings.Left(AData("ca_gubun"), 1)
 
                 Select Case Trim(AData("ca_cheori") & "")
                     Case "1"
@@ -293,7 +293,7 @@ Partial Public Class FrmCallList
                     .Cells(i, .Columns("일자").Index).Value = Format(Val(Trim(AData("ca_ymd"))), "0000-00-00")
                 End If
 
-                .Cells(i, .Columns("구분").Index).Value = GubunRead(sID, "") '구분
+                .Cells(i, .Columns("구분").Index).Value = GubunRead(Gubun, "") '구분
                 .Cells(i, .Columns("처리").Index).Value = sCheori '처리
                 .Cells(i, .Columns("차트번호").Index).Value = Trim(AData("ca_chart") & "") '차트번호
                 .Cells(i, .Columns("고객명").Index).Value = Trim(AData("ca_name") & "") '고객명

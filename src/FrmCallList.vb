@@ -78,7 +78,7 @@ Partial Public Class FrmCallList
     End Sub
 
     Public Sub TempListLoad(Optional ByVal TempChart As String = "")
-        Dim Tuseyn As String = ""
+        Dim Gubun As String = ""
         Dim row As Integer = 0
         Dim SelSQL As String
         Dim DR As DataRow
@@ -130,7 +130,7 @@ Partial Public Class FrmCallList
                 row = 0
                 For Each DR In DT.Rows
                     '진료구분
-                    Tuseyn = Strings.Left(DR("ca_gubun"), 1)
+                    Gubun = Strings.Left(DR("ca_gubun"), 1)
                     '처리상태
                     Dim ChuriStr As String
                     Select Case Trim(DR("ca_cheori") & "")
@@ -154,7 +154,7 @@ Partial Public Class FrmCallList
                     ' Val drops leading zeros, and the mask pads them back, so an 8-digit yyyyMMdd
                     ' value displays as yyyy-MM-dd.
                     If Trim(DR("ca_ymd")) <> "" Then .Cells(row, .Columns("일자").Index).Value = Format(Val(Trim(DR("ca_ymd"))), "0000-00-00")
-                    .Cells(row, .Columns("구분").Index).Value = ModCRM.GubunRead(Tuseyn, "")
+                    .Cells(row, .Columns("구분").Index).Value = ModCRM.GubunRead(Gubun, "")
                     .Cells(row, .Columns("처리").Index).Value = ChuriStr
                     .Cells(row, .Columns("차트번호").Index).Value = Trim(DR("ca_chart") & "")
                     .Cells(row, .Columns("고객명").Index).Value = Trim(DR("ca_name") & "")

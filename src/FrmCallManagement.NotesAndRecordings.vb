@@ -201,10 +201,10 @@ Partial Public Class FrmCallManagement
     ''' Reads the recording of that key from the recording server and saves it through a save
     ''' dialog.
     ''' </summary>
-    Friend Sub KTRecodeFileDownload(Seq As String, Mode As Integer, Chart As String, Name As String, Tel As String)
+    Friend Sub KTRecodeFileDownload(RecodeNum As String, Mode As Integer, Chart As String, Name As String, Tel As String)
         If Not RecodeServerOpen() Then Exit Sub
         Dim dt As New DataTable
-        Using da As New MySql.Data.MySqlClient.MySqlDataAdapter(SqlParamCommand(svCon, "SELECT rc_detail, HEX(rc_data) rc_hex FROM recording WHERE rc_callid = @p0", Seq))
+        Using da As New MySql.Data.MySqlClient.MySqlDataAdapter(SqlParamCommand(svCon, "SELECT rc_detail, HEX(rc_data) rc_hex FROM recording WHERE rc_callid = @p0", RecodeNum))
             da.Fill(dt)
         End Using
         Dim Detail As RecodeJsonDetail = If(dt.Rows.Count = 0, Nothing, JsonConvert.DeserializeObject(Of RecodeJsonDetail)(dt.Rows(0)("rc_detail") & ""))
@@ -219,10 +219,10 @@ Partial Public Class FrmCallManagement
     ''' <summary>
     ''' Marks the recording deleted on the recording server and clears the call's recording key.
     ''' </summary>
-    Friend Sub KTRecodeDelete(FileName As String, ccAuto As Integer)
+    Friend Sub KTRecodeDelete(RecodeNum As String, ccAuto As Integer)
         If Not RecodeServerOpen() Then Exit Sub
-        Dim Detail As New RecodeJsonDetail With {.CallId = FileName, .Flag = 1, .Used = "N"}
-        SqlParamCommand(svCon, "UPDATE recording SET rc_detail = @p0 WHERE rc_callid = @p1", JsonConvert.SerializeObject(Detail), FileName).ExecuteNonQuery()
+        Dim Detail As New RecodeJsonDetail With {.CallId = RecodeNum, .Flag = 1, .Used = "N"}
+        SqlParamCommand(svCon, "UPDATE recording SET rc_detail = @p0 WHERE rc_callid = @p1", JsonConvert.SerializeObject(Detail), RecodeNum).ExecuteNonQuery()
         SqlExecute("UPDATE crmcall SET cc_etc1 = '' WHERE cc_auto = @p0", ccAuto)
         Popup("녹취기록이 삭제되었습니다", Me)
     End Sub

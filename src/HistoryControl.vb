@@ -259,9 +259,9 @@ Public Class HistoryControl
             If TxtPastSearch.Text <> "" Then
                 ' Colons and dashes are removed so a typed time such as 09:30:00 becomes 093000,
                 ' matching the digit-only form that CallLoad reformats for display.
-                Dim Ltime As String = Replace(Replace(TxtPastSearch.Text, ":", ""), "-", "")
+                Dim SearchStr As String = Replace(Replace(TxtPastSearch.Text, ":", ""), "-", "")
                 ' The search keeps the loaded chart, number and temp-saved flag.
-                CallLoad(chart, Ltime, searchTel, tempGubun)
+                CallLoad(chart, SearchStr, searchTel, tempGubun)
             Else
                 CallLoad(chart, "", searchTel, tempGubun)
             End If

@@ -86,9 +86,9 @@ Module ModCRM
         ' Deletes files in all subfolders but leaves the folders. Files that cannot be deleted are
         ' skipped without notice.
         Dim xlist As String() = IO.Directory.GetFiles(Dir.FullName, "*.*", IO.SearchOption.AllDirectories)
-        For Each strDelFolder In xlist
+        For Each strDelFile In xlist
             Try
-                System.IO.File.Delete(strDelFolder)
+                System.IO.File.Delete(strDelFile)
             Catch ex As Exception
             End Try
         Next
