@@ -410,7 +410,7 @@ ORDER BY cc_ymd, cc_stime DESC "
                 .Cells(sRow, .Columns("수발신").Index).Value = If(Trim(dr("cc_gubun") & "") = "0", "수신", "발신")
                 RecordingButtonVisible(sRow, MyRecording, MyRecodeNum, MyRTime)
                 ' Odd rows get a light gray background.
-                If (sRow Mod 2) = 1 Then .Rows(sRow).BackColor = Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(241, Byte), Integer))
+                If (sRow Mod 2) = 1 Then .Rows(sRow).BackColor = Color.FromArgb(241, 241, 241)
                 ' The row keeps cc_auto as its key.
                 .Rows(sRow).Tag = ccAuto
                 sRow += 1

@@ -67,8 +67,6 @@ Partial Public Class FrmCallList
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If cmbGubun.Items.Count <= 0 Then Exit Sub
 
-            Dim Asheet = sprSum.Sheets(0)
-
             ' A summary row index is used as the combo index. Setting it raises
             ' SelectedIndexChanged, which reloads today's calls and the counts.
             cmbGubun.SelectedIndex = e.Row
@@ -167,9 +165,7 @@ Partial Public Class FrmCallList
 
         sprMiList.Sheets(0).RowCount = 0
 
-        Dim dt1 As DateTime = dtpMSymd.Value
-        Dim dt2 As DateTime = dtpMEymd.Value
-        Dim result As TimeSpan = dt2 - dt1
+        Dim result As TimeSpan = dtpMEymd.Value - dtpMSymd.Value
 
         ' A negative day count means the end date is before the start date. A single-day range is
         ' allowed.
@@ -405,7 +401,6 @@ Partial Public Class FrmCallList
             Exit Sub
         End If
 
-        Dim sht = sprMiList.Sheets(0)
         Dim nCnt As Integer = 0
         With sprMiList.Sheets(0)
             For i As Integer = 0 To .Rows.Count - 1
@@ -418,7 +413,6 @@ Partial Public Class FrmCallList
             If nCnt = 0 Then
                 Msg("변환할 통화내용을 체크해주세요.", MessageBoxButtons.OK, 1, "")
                 sprMiList.Focus()
-                sht = Nothing
                 Exit Sub
             End If
 
@@ -440,11 +434,9 @@ Partial Public Class FrmCallList
                 ' After the reload, converted rows drop out of the unchecked view because their
                 ' ca_conv is now '1'.
                 MIRegiListLoad()
-                sht = Nothing
                 Exit Sub
             End If
         End With
-        sht = Nothing
     End Sub
 
     Private Sub AdviceConv(ByVal Chart As String, ByVal Name As String, ByVal Auto As Integer, ByVal Tel As String)

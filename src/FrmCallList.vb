@@ -88,9 +88,7 @@ Partial Public Class FrmCallList
             ' The grid is cleared first, so an invalid range or an empty result leaves it showing
             ' no rows.
             .RowCount = 0
-            Dim TimeSum As TimeSpan
-            Dim Sym As Date = dtpSymd.Value
-            TimeSum = dtpEYmd.Value - Sym
+            Dim TimeSum As TimeSpan = dtpEYmd.Value - dtpSymd.Value
             ' TimeSpan.Days truncates toward zero, so an end only hours before the start (for
             ' example -5 hours) still gives 0 and passes; only a gap of a full day or more is
             ' rejected.

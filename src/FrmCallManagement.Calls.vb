@@ -301,7 +301,7 @@ Partial Public Class FrmCallManagement
         Dim cName As String = Replace(e.Item.Caption, " ", "")
         Select Case cName
             Case "회선청약"
-                Dim ktCode As Integer = KT.LineJoin(KTRecord.AuthKey)
+                KT.LineJoin(KTRecord.AuthKey)
             Case "환경설정"
                 KT.SetMyInfo()
             Case "비밀번호찾기"
@@ -492,8 +492,7 @@ Partial Public Class FrmCallManagement
     End Function
 
     Private Sub TempDataChk(ByVal Chart As String, ByVal Tel As String)
-        Dim blTempSave As Boolean = TempData(Chart, Tel)
-        If blTempSave = True Then
+        If TempData(Chart, Tel) Then
             ' This only sets the highlight. Nothing in this method resets it when no temp save is
             ' found.
             xTabTemp.Appearance.Header.BackColor = Color.FromArgb(255, 128, 0) '임시저장 탭 색깔

@@ -173,8 +173,7 @@ Partial Public Class FrmCallManagement
     End Sub
 
     Private Sub MainFormCaption()
-        Dim localIpAddress = String.Empty
-        localIpAddress = NetworkUtils.GetLocalIpAddress().ToString()
+        Dim localIpAddress = NetworkUtils.GetLocalIpAddress().ToString()
 
         Dim USRNAME = ""
         If Trim(CUsrR.ID) <> "" Then USRNAME = "【 사용자 : " + userNameSeek(CUsrR.ID) + "(" + CUsrR.ID + ") 】"
@@ -420,9 +419,7 @@ AND bl_code = '{My.Computer.Name}' "
     End Sub
 
     Private Sub btn환자정보_Click(sender As Object, e As EventArgs) Handles sBtnWj.Click
-        Dim Chart As String = ""
-
-        Chart = Trim(txtChart.Text & "")
+        Dim Chart As String = Trim(txtChart.Text & "")
 
         If Chart <> "" Then
             ' Sends the bare chart number over the same socket used for login messages. Nothing is

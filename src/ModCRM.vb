@@ -163,7 +163,7 @@ Module ModCRM
         ' The 100-character buffer comes back padded with NULs. GetStr removes them and Trim
         ' removes the remaining spaces, so values longer than 99 characters arrive truncated.
         Temp = GetStr(Temp)
-        Return Trim(Temp.ToString)
+        Return Trim(Temp)
     End Function
 
     Public Function Bytes_To_Hex(ByVal Input As Byte()) As String
