@@ -1,6 +1,6 @@
 Imports pelnodexModCommon
 
-' Jobs 2 (incoming/outgoing call), 3 (dial out) and 4 (number lookup).
+' Incoming and outgoing calls, dialling out and number lookup.
 Public Class CallTests
 
     Private Shared Function CallRow(Tel As String) As DataRow

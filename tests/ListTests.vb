@@ -1,6 +1,6 @@
 Imports pelnodexModCommon
 
-' Jobs 11 (call list window), 12 (KT recordings) and 18 (U+ server info).
+' The call list window, KT recordings and the U+ server info.
 Public Class ListTests
 
     Private Shared Function OpenCallList() As ixteVo.FrmCallList

@@ -1,4 +1,4 @@
-' Jobs 5 (write a call note), 6 (history) and 7 (delete the loaded note).
+' Writing a call note, its history and deleting the loaded note.
 Public Class NoteTests
 
     Private Shared Function LookUp(Tel As String) As ixteVo.FrmCallManagement

@@ -1,8 +1,8 @@
 Imports ConvenientLib
 Imports pelnodexModCommon
 
-' Jobs 8 (booking), 9 (patient info), 10 (handover), 13 (main call list), 14 (contacts),
-' 15 (phone settings), 16 (menus), 17 (tray and exit).
+' Booking, patient info, handover, the main call list, contacts, phone settings, menus, and
+' the tray and exit.
 Public Class ProgramTests
 
     <Fact>

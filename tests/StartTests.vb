@@ -1,6 +1,6 @@
 Imports pelnodexModCommon
 
-' Job 1: start.
+' Start.
 Public Class StartTests
 
     <Fact>
