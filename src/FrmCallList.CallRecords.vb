@@ -133,7 +133,7 @@ Partial Public Class FrmCallList
                 tmpTelnum = Trim(.Cells(e.Row, .Columns("전화번호").Index).Value & "")
 
                 If Msg("선택한 녹취파일을 다운로드 하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Sub
-                public_Main.KTRecodeFileDownload(RecodeNum, 0, tmpChartnum, tmpName, tmpTelnum)
+                mainForm.KTRecodeFileDownload(RecodeNum, 0, tmpChartnum, tmpName, tmpTelnum)
             End If
         End With
     End Sub
@@ -147,7 +147,7 @@ Partial Public Class FrmCallList
             ccAuto = CInt(.Rows(.ActiveRowIndex).Tag)
             RecodeNum = CStr(.Cells(.ActiveRowIndex, .Columns("다운로드").Index).Tag)
 
-            public_Main.KTRecodeDelete(RecodeNum, ccAuto)
+            mainForm.KTRecodeDelete(RecodeNum, ccAuto)
             ' The list is reloaded so the deleted record disappears from the grid.
             ListPHLoad()
         End With

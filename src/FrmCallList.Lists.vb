@@ -110,21 +110,21 @@ Partial Public Class FrmCallList
             Dim Gubun As String = ""
             For Each dR As DataRow In dt.Rows
                 Gubun = Strings.Left(dR("ca_gubun"), 1)
-                Dim chkstr As String = Trim(dR("ca_cheori") & "")
-                Dim chkstr2 As String
-                Select Case chkstr
+                Dim cheori As String = Trim(dR("ca_cheori") & "")
+                Dim cheoriName As String
+                Select Case cheori
                     Case "1"
-                        chkstr2 = "문의"
+                        cheoriName = "문의"
                     Case "2"
-                        chkstr2 = "미처리"
+                        cheoriName = "미처리"
                     Case "3"
-                        chkstr2 = "보류"
+                        cheoriName = "보류"
                     Case "4"
-                        chkstr2 = "완료"
+                        cheoriName = "완료"
                     Case "5"
-                        chkstr2 = "처리불가"
+                        cheoriName = "처리불가"
                     Case Else
-                        chkstr2 = ""
+                        cheoriName = ""
                 End Select
 
                 ' The whole DataRow is kept in column 0 so a double-click can pass it to the main
@@ -137,7 +137,7 @@ Partial Public Class FrmCallList
                     .Cells(sRow, .Columns("일자").Index).Value = Format(Val(Trim(dR("ca_ymd"))), "0000-00-00")
                 End If
                 .Cells(sRow, .Columns("구분").Index).Value = ModCRM.GubunRead(Gubun, "")
-                .Cells(sRow, .Columns("처리").Index).Value = chkstr2
+                .Cells(sRow, .Columns("처리").Index).Value = cheoriName
                 .Cells(sRow, .Columns("차트번호").Index).Value = Trim(dR("ca_chart") & "")
                 .Cells(sRow, .Columns("고객명").Index).Value = Trim(dR("ca_name") & "")
                 .Cells(sRow, .Columns("작성자").Index).Value = Trim(dR("ca_adduser") & "")

@@ -28,12 +28,12 @@ Partial Public Class FrmCallList
     Friend WithEvents cmsRecode As ContextMenuStrip
     Friend WithEvents tsmRecodeDelete As ToolStripMenuItem
 
-    Private WithEvents public_Main As FrmCallManagement
+    Private WithEvents mainForm As FrmCallManagement
 
     Public Sub New(ByVal frmCallManagement As FrmCallManagement)
         InitializeComponent()
         '전달인자
-        Me.public_Main = frmCallManagement
+        Me.mainForm = frmCallManagement
     End Sub
     Friend TempBool As Boolean = False
     Friend TempChart As String
